@@ -1,0 +1,8 @@
+Imports MetroFramework
+
+''' <summary>
+''' Merges with the Partial designer class, which declares the MetroUserControl base.
+''' </summary>
+Public Class OptionsControl
+
+End Class
