@@ -1,0 +1,17 @@
+Public Class StartTest
+    Inherits MainFormTest
+
+    <Fact>
+    Public Sub MainWindowShowsOptionsOneDefaultTargetAndTheLanguages()
+        Assert.True(MainForm.OptionsControlMain.Visible)
+        Assert.True(MainForm.MetroButton1.Visible)
+        Assert.True(MainForm.MB_ADD_TARGET.Enabled)
+        Dim target As SaveTargetControl = Assert.Single(Targets())
+        Assert.Equal("Desktop", target.GetTargetName())
+        Assert.Equal("", target.GetTargetPath())
+        Assert.Equal("JPG", target.GetFileType())
+        Assert.Equal(7, target.GetQuality())
+        Assert.Equal({"deutsch", "english"}, MainForm.MC_LANGUAGE.Items.Cast(Of String)().OrderBy(Function(s) s))
+    End Sub
+
+End Class
