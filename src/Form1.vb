@@ -12,16 +12,18 @@ Public Class Form1
         Dim lngDir As String = System.Environment.GetFolderPath(Environment.SpecialFolder.ApplicationData)
         lngDir = lngDir & "\Telratro" & "\JustScan"
 
-        ' The folder must exist; GetFiles throws DirectoryNotFoundException otherwise.
+        ' Where the folder does not exist yet, as on a first run, the list stays empty.
         Dim di As New System.IO.DirectoryInfo(lngDir)
 
-        For Each fi In di.GetFiles("*.lng")
-            ' Drops the last four characters, the ".lng" extension, e.g. "english.lng" becomes
-            ' "english".
-            MC_LANGUAGE.Items.Add(fi.Name.Substring(0, fi.Name.Length - 4))
+        If di.Exists Then
+            For Each fi In di.GetFiles("*.lng")
+                ' Drops the last four characters, the ".lng" extension, e.g. "english.lng" becomes
+                ' "english".
+                MC_LANGUAGE.Items.Add(fi.Name.Substring(0, fi.Name.Length - 4))
 
 
-        Next
+            Next
+        End If
 
     End Sub
 
@@ -308,6 +310,7 @@ Public Class Form1
         If result = Windows.Forms.DialogResult.OK Then
             WriteConfig(saveFileDialog1.FileName)
         End If
+        saveFileDialog1.Dispose()
 
 
     End Sub

@@ -28,17 +28,21 @@ Public Class SaveTargetControl
 
         Me.NameTile.Text = name
 
-        ' Only the exact strings PDF, PNG, TIFF and JPG change the icon; any other value keeps the
-        ' current one. The file type combo box selection is not changed here.
+        ' Only the exact strings PDF, PNG, TIFF and JPG change the icon and the file type combo
+        ' box selection; any other value keeps the current ones.
         Select Case filetype
             Case "PDF"
                 Me.NameTile.TileImage = ImageList1.Images.Item(0)
+                Me.MC_FILETYPE.SelectedIndex = 3
             Case "PNG"
                 Me.NameTile.TileImage = ImageList1.Images.Item(1)
+                Me.MC_FILETYPE.SelectedIndex = 1
             Case "TIFF"
                 Me.NameTile.TileImage = ImageList1.Images.Item(2)
+                Me.MC_FILETYPE.SelectedIndex = 2
             Case "JPG"
                 Me.NameTile.TileImage = ImageList1.Images.Item(3)
+                Me.MC_FILETYPE.SelectedIndex = 0
 
         End Select
 
@@ -149,9 +153,12 @@ Public Class SaveTargetControl
     ''' </summary>
     Private Sub SaveTargetControl_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        ' Index 6 is quality 7 through GetQuality, and index 0 is JPG.
+        ' Index 6 is quality 7 through GetQuality, and index 0, JPG, is taken where SetTargetText
+        ' chose no file type.
         Me.MC_QUAL.SelectedIndex = 6
-        Me.MC_FILETYPE.SelectedIndex = 0
+        If Me.MC_FILETYPE.SelectedIndex = -1 Then
+            Me.MC_FILETYPE.SelectedIndex = 0
+        End If
 
         If Me.MR_DESKTOP.Checked = True Then
             m_path_str = ""
@@ -210,6 +217,7 @@ Public Class SaveTargetControl
                 ' MR_DESKTOP_CheckedChanged and clears the path.
                 Me.MR_DESKTOP.Checked = True
             End If
+            fs.Dispose()
 
         End If
 

@@ -126,11 +126,16 @@ Public Class SaveTargetControlList
 
                 ' The table is cleared and the remaining tiles are re-added in TargetList order,
                 ' so the rows close up with no gap.
+                ' The removed tile and the old dummy panels are kept aside to be disposed.
+                Dim oldControls As New List(Of Control)(TB_MAIN.Controls.Cast(Of Control))
                 TB_MAIN.Controls.Clear()
                 TB_MAIN.ColumnStyles.Clear()
                 TB_MAIN.RowStyles.Clear()
 
                 TargetList.Remove(target)
+                For Each ctl In oldControls
+                    If Not TargetList.Contains(TryCast(ctl, SaveTargetControl)) Then ctl.Dispose()
+                Next
                 For Each Savetarget In TargetList
                     TB_MAIN.RowStyles.Add(New RowStyle(SizeType.Absolute, 90.0F))
                     TB_MAIN.Controls.Add(Savetarget, 0, TB_MAIN.RowStyles.Count - 1)

@@ -14,4 +14,18 @@ Public Class StartTest
         Assert.Equal({"deutsch", "english"}, MainForm.MC_LANGUAGE.Items.Cast(Of String)().OrderBy(Function(s) s))
     End Sub
 
+    <Fact>
+    Public Sub FirstRunWithoutTheLanguageFolderLoadsWithAnEmptyList()
+        IO.Directory.Delete(LanguageFolder, True)
+        Dim failure As Exception = Nothing
+        Dim record As Threading.ThreadExceptionEventHandler = Sub(sender, e) failure = e.Exception
+        AddHandler Application.ThreadException, record
+        Using form As New Form1()
+            form.Show()
+            RemoveHandler Application.ThreadException, record
+            Assert.Null(failure)
+            Assert.Empty(form.MC_LANGUAGE.Items)
+        End Using
+    End Sub
+
 End Class

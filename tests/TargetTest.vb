@@ -14,6 +14,13 @@ Public Class TargetTest
     End Sub
 
     <Fact>
+    Public Sub TargetAddedWithAFileTypeKeepsItOnceShown()
+        MainForm.SaveTargetConfigControl1.SaveTargetControlList1.AddSaveTarget("Scans", "", Guid.NewGuid().ToString(), "PDF", True)
+        Application.DoEvents()
+        Assert.Equal("PDF", SavedTargets(SaveConfig())(1).Attribute("filetype").Value)
+    End Sub
+
+    <Fact>
     Public Sub TileSettingsReachItsTarget()
         Dim tile As SaveTargetControl = Targets()(0)
         Dim colours As Color() = {Color.Red, Color.Lime, Color.Blue, Color.Yellow}
