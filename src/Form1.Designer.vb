@@ -28,7 +28,7 @@ Partial Class Form1
         Me.SaveTargetConfigControl1 = New JustScanConfigTool.SaveTargetConfigControl()
         Me.MetroPanel1 = New MetroFramework.Controls.MetroPanel()
         Me.MB_ADD_TARGET = New MetroFramework.Controls.MetroButton()
-        Me.MetroButton1 = New MetroFramework.Controls.MetroButton()
+        Me.MB_SAVE_CONFIG = New MetroFramework.Controls.MetroButton()
         Me.MetroLabel1 = New MetroFramework.Controls.MetroLabel()
         Me.MetroPanel2 = New MetroFramework.Controls.MetroPanel()
         Me.ML_LANGUAGE = New MetroFramework.Controls.MetroLabel()
@@ -92,7 +92,7 @@ Partial Class Form1
         '
         Me.TableLayoutPanel1.SetColumnSpan(Me.MetroPanel1, 2)
         Me.MetroPanel1.Controls.Add(Me.MB_ADD_TARGET)
-        Me.MetroPanel1.Controls.Add(Me.MetroButton1)
+        Me.MetroPanel1.Controls.Add(Me.MB_SAVE_CONFIG)
         Me.MetroPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.MetroPanel1.HorizontalScrollbarBarColor = True
         Me.MetroPanel1.HorizontalScrollbarHighlightOnWheel = False
@@ -113,13 +113,13 @@ Partial Class Form1
         Me.MB_ADD_TARGET.TabIndex = 4
         Me.MB_ADD_TARGET.Text = "Add Target"
         '
-        'MetroButton1
+        'MB_SAVE_CONFIG
         '
-        Me.MetroButton1.Location = New System.Drawing.Point(3, 3)
-        Me.MetroButton1.Name = "MetroButton1"
-        Me.MetroButton1.Size = New System.Drawing.Size(168, 38)
-        Me.MetroButton1.TabIndex = 2
-        Me.MetroButton1.Text = "Save Config"
+        Me.MB_SAVE_CONFIG.Location = New System.Drawing.Point(3, 3)
+        Me.MB_SAVE_CONFIG.Name = "MB_SAVE_CONFIG"
+        Me.MB_SAVE_CONFIG.Size = New System.Drawing.Size(168, 38)
+        Me.MB_SAVE_CONFIG.TabIndex = 2
+        Me.MB_SAVE_CONFIG.Text = "Save Config"
         '
         'MetroLabel1
         '
@@ -187,7 +187,7 @@ Partial Class Form1
     Friend WithEvents OptionsControlMain As JustScanConfigTool.OptionsControl
     Friend WithEvents SaveTargetConfigControl1 As JustScanConfigTool.SaveTargetConfigControl
     Friend WithEvents MetroPanel1 As MetroFramework.Controls.MetroPanel
-    Friend WithEvents MetroButton1 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MB_SAVE_CONFIG As MetroFramework.Controls.MetroButton
     Friend WithEvents MetroLabel2 As MetroFramework.Controls.MetroLabel
     Friend WithEvents MetroLabel1 As MetroFramework.Controls.MetroLabel
     Friend WithEvents MB_ADD_TARGET As MetroFramework.Controls.MetroButton

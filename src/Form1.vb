@@ -294,7 +294,7 @@ Public Class Form1
 
     End Sub
 
-    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MetroButton1.Click
+    Private Sub MB_SAVE_CONFIG_Click(sender As Object, e As EventArgs) Handles MB_SAVE_CONFIG.Click
 
         Dim saveFileDialog1 As New SaveFileDialog()
         saveFileDialog1.InitialDirectory = Environment.GetFolderPath(Environment.SpecialFolder.Desktop)
@@ -323,7 +323,7 @@ Public Class Form1
         End If
     End Sub
 
-    Private Sub MetroButton3_Click(sender As Object, e As EventArgs) Handles MB_ADD_TARGET.Click
+    Private Sub MB_ADD_TARGET_Click(sender As Object, e As EventArgs) Handles MB_ADD_TARGET.Click
         SaveTargetConfigControl1.AddTarget()
         UpdateAddButton()
     End Sub

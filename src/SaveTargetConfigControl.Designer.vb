@@ -23,7 +23,7 @@ Partial Class SaveTargetConfigControl
     <System.Diagnostics.DebuggerStepThrough()> _
     Private Sub InitializeComponent()
         Me.TableLayoutPanel1 = New System.Windows.Forms.TableLayoutPanel()
-        Me.MetroButton1 = New MetroFramework.Controls.MetroButton()
+        Me.MB_ADD_TARGET = New MetroFramework.Controls.MetroButton()
         Me.SaveTargetControlList1 = New JustScanConfigTool.SaveTargetControlList()
         Me.TableLayoutPanel1.SuspendLayout()
         Me.SuspendLayout()
@@ -34,7 +34,7 @@ Partial Class SaveTargetConfigControl
         Me.TableLayoutPanel1.ColumnCount = 1
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Percent, 100.0!))
         Me.TableLayoutPanel1.ColumnStyles.Add(New System.Windows.Forms.ColumnStyle(System.Windows.Forms.SizeType.Absolute, 20.0!))
-        Me.TableLayoutPanel1.Controls.Add(Me.MetroButton1, 0, 1)
+        Me.TableLayoutPanel1.Controls.Add(Me.MB_ADD_TARGET, 0, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.SaveTargetControlList1, 0, 0)
         Me.TableLayoutPanel1.Dock = System.Windows.Forms.DockStyle.Fill
         Me.TableLayoutPanel1.Location = New System.Drawing.Point(0, 0)
@@ -45,14 +45,14 @@ Partial Class SaveTargetConfigControl
         Me.TableLayoutPanel1.Size = New System.Drawing.Size(412, 290)
         Me.TableLayoutPanel1.TabIndex = 0
         '
-        'MetroButton1
+        'MB_ADD_TARGET
         '
-        Me.MetroButton1.Location = New System.Drawing.Point(3, 243)
-        Me.MetroButton1.Name = "MetroButton1"
-        Me.MetroButton1.Size = New System.Drawing.Size(119, 44)
-        Me.MetroButton1.TabIndex = 0
-        Me.MetroButton1.Text = "Ziel Hinzufügen"
-        Me.MetroButton1.Visible = False
+        Me.MB_ADD_TARGET.Location = New System.Drawing.Point(3, 243)
+        Me.MB_ADD_TARGET.Name = "MB_ADD_TARGET"
+        Me.MB_ADD_TARGET.Size = New System.Drawing.Size(119, 44)
+        Me.MB_ADD_TARGET.TabIndex = 0
+        Me.MB_ADD_TARGET.Text = "Ziel Hinzufügen"
+        Me.MB_ADD_TARGET.Visible = False
         '
         'SaveTargetControlList1
         '
@@ -77,7 +77,7 @@ Partial Class SaveTargetConfigControl
 
     End Sub
     Friend WithEvents TableLayoutPanel1 As System.Windows.Forms.TableLayoutPanel
-    Friend WithEvents MetroButton1 As MetroFramework.Controls.MetroButton
+    Friend WithEvents MB_ADD_TARGET As MetroFramework.Controls.MetroButton
     Friend WithEvents SaveTargetControlList1 As JustScanConfigTool.SaveTargetControlList
 
 End Class

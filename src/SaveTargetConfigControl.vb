@@ -9,12 +9,12 @@ Public Class SaveTargetConfigControl
         SaveTargetControlList1.AddDummy()
     End Sub
 
-    Private Sub MetroButton1_Click(sender As Object, e As EventArgs) Handles MetroButton1.Click
+    Private Sub MB_ADD_TARGET_Click(sender As Object, e As EventArgs) Handles MB_ADD_TARGET.Click
         AddTarget()
 
         ' Load already adds one target, so the button disables once a second exists.
         If SaveTargetControlList1.GetTargetList.Count > 1 Then
-            MetroButton1.Enabled = False
+            MB_ADD_TARGET.Enabled = False
         End If
 
 

@@ -143,7 +143,7 @@ Public Class SaveTargetControl
 
     End Sub
 
-    Private Sub MetroComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MC_QUAL.SelectedIndexChanged
+    Private Sub MC_QUAL_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MC_QUAL.SelectedIndexChanged
 
     End Sub
 

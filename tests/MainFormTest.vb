@@ -65,7 +65,7 @@ Public MustInherit Class MainFormTest
     Protected Function SaveConfig() As XElement
         Dim file As String = IO.Path.Combine(Folder, Guid.NewGuid().ToString("N") & ".xml")
         AnswerDialog(file)
-        MainForm.MetroButton1.PerformClick()
+        MainForm.MB_SAVE_CONFIG.PerformClick()
         Return XElement.Load(file)
     End Function
 

@@ -41,7 +41,7 @@ Public Class SaveConfigTest
     Public Sub CancelWritesNothing()
         Dim file As String = IO.Path.Combine(Folder, "cancelled.xml")
         AnswerDialog(file, accept:=False)
-        MainForm.MetroButton1.PerformClick()
+        MainForm.MB_SAVE_CONFIG.PerformClick()
         Assert.False(IO.File.Exists(file))
     End Sub
 

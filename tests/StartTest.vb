@@ -4,7 +4,7 @@ Public Class StartTest
     <Fact>
     Public Sub MainWindowShowsOptionsOneDefaultTargetAndTheLanguages()
         Assert.True(MainForm.OptionsControlMain.Visible)
-        Assert.True(MainForm.MetroButton1.Visible)
+        Assert.True(MainForm.MB_SAVE_CONFIG.Visible)
         Assert.True(MainForm.MB_ADD_TARGET.Enabled)
         Dim target As SaveTargetControl = Assert.Single(Targets())
         Assert.Equal("Desktop", target.GetTargetName())
