@@ -223,7 +223,7 @@ Public Class Form1
             writer.WriteElementString("laser", CType(GetValueFromToggle(OptionsControlMain.TG_E_LASER), String))
             writer.WriteElementString("led", CType(GetValueFromToggle(OptionsControlMain.TG_E_LED), String))
             writer.WriteElementString("flash", CType(GetValueFromToggle(OptionsControlMain.TG_E_FLASH), String))
-            writer.WriteElementString("autocrop", CType(GetValueFromToggle(OptionsControlMain.TG_E_AUTOSCROP), String))
+            writer.WriteElementString("autocrop", CType(GetValueFromToggle(OptionsControlMain.TG_E_AUTOCROP), String))
             writer.WriteElementString("autoscan", CType(GetValueFromToggle(OptionsControlMain.TG_E_AUTOSCAN), String))
 
             writer.WriteElementString("resizable", CType(GetValueFromToggle(OptionsControlMain.TG_E_RESIZEABLE), String))

@@ -52,7 +52,7 @@ Partial Class OptionsControl
         Me.MC_WHITEBALANCE = New MetroFramework.Controls.MetroComboBox
         Me.TG_E_COLORMODE = New JustScanConfigTool.ToggleControl
         Me.TG_E_DPI = New JustScanConfigTool.ToggleControl
-        Me.TG_E_AUTOSCROP = New JustScanConfigTool.ToggleControl
+        Me.TG_E_AUTOCROP = New JustScanConfigTool.ToggleControl
         Me.TG_E_AUTOSCAN = New JustScanConfigTool.ToggleControl
         Me.TG_E_LED = New JustScanConfigTool.ToggleControl
         Me.TG_E_LASER = New JustScanConfigTool.ToggleControl
@@ -107,7 +107,7 @@ Partial Class OptionsControl
         Me.TableLayoutPanel1.Controls.Add(Me.MC_WHITEBALANCE, 2, 14)
         Me.TableLayoutPanel1.Controls.Add(Me.TG_E_COLORMODE, 1, 1)
         Me.TableLayoutPanel1.Controls.Add(Me.TG_E_DPI, 1, 2)
-        Me.TableLayoutPanel1.Controls.Add(Me.TG_E_AUTOSCROP, 1, 3)
+        Me.TableLayoutPanel1.Controls.Add(Me.TG_E_AUTOCROP, 1, 3)
         Me.TableLayoutPanel1.Controls.Add(Me.TG_E_AUTOSCAN, 1, 4)
         Me.TableLayoutPanel1.Controls.Add(Me.TG_E_LED, 1, 6)
         Me.TableLayoutPanel1.Controls.Add(Me.TG_E_LASER, 1, 7)
@@ -418,16 +418,16 @@ Partial Class OptionsControl
         Me.TG_E_DPI.Size = New System.Drawing.Size(80, 20)
         Me.TG_E_DPI.TabIndex = 48
         '
-        'TG_E_AUTOSCROP
+        'TG_E_AUTOCROP
         '
-        Me.TG_E_AUTOSCROP.Checked = False
-        Me.TG_E_AUTOSCROP.Location = New System.Drawing.Point(152, 127)
-        Me.TG_E_AUTOSCROP.Margin = New System.Windows.Forms.Padding(0, 3, 0, 0)
-        Me.TG_E_AUTOSCROP.MaximumSize = New System.Drawing.Size(80, 20)
-        Me.TG_E_AUTOSCROP.MinimumSize = New System.Drawing.Size(0, 20)
-        Me.TG_E_AUTOSCROP.Name = "TG_E_AUTOSCROP"
-        Me.TG_E_AUTOSCROP.Size = New System.Drawing.Size(80, 20)
-        Me.TG_E_AUTOSCROP.TabIndex = 49
+        Me.TG_E_AUTOCROP.Checked = False
+        Me.TG_E_AUTOCROP.Location = New System.Drawing.Point(152, 127)
+        Me.TG_E_AUTOCROP.Margin = New System.Windows.Forms.Padding(0, 3, 0, 0)
+        Me.TG_E_AUTOCROP.MaximumSize = New System.Drawing.Size(80, 20)
+        Me.TG_E_AUTOCROP.MinimumSize = New System.Drawing.Size(0, 20)
+        Me.TG_E_AUTOCROP.Name = "TG_E_AUTOCROP"
+        Me.TG_E_AUTOCROP.Size = New System.Drawing.Size(80, 20)
+        Me.TG_E_AUTOCROP.TabIndex = 49
         '
         'TG_E_AUTOSCAN
         '
@@ -639,7 +639,7 @@ Partial Class OptionsControl
     Friend WithEvents MC_WHITEBALANCE As MetroFramework.Controls.MetroComboBox
     Friend WithEvents TG_E_COLORMODE As JustScanConfigTool.ToggleControl
     Friend WithEvents TG_E_DPI As JustScanConfigTool.ToggleControl
-    Friend WithEvents TG_E_AUTOSCROP As JustScanConfigTool.ToggleControl
+    Friend WithEvents TG_E_AUTOCROP As JustScanConfigTool.ToggleControl
     Friend WithEvents TG_E_AUTOSCAN As JustScanConfigTool.ToggleControl
     Friend WithEvents TG_E_LED As JustScanConfigTool.ToggleControl
     Friend WithEvents TG_E_LASER As JustScanConfigTool.ToggleControl
