@@ -103,9 +103,7 @@ Public Class Form1
     Private Sub WriteAutoCrop(ByRef writer As XmlWriter)
         ' The raw index is written, so the list order defines the file values, and no selection
         ' gives -1.
-        Dim autocrop_mode As Integer = OptionsControlMain.MC_AUTOCROP.SelectedIndex
-
-        WriteAttribute(writer, "autocrop_mode", autocrop_mode)
+        WriteAttribute(writer, "autocrop_mode", OptionsControlMain.MC_AUTOCROP.SelectedIndex)
 
     End Sub
 
@@ -133,8 +131,7 @@ Public Class Form1
 
     Private Sub WriteFilter(ByRef writer As XmlWriter)
         ' Like autocrop, the raw index is written, so no selection gives "-1".
-        Dim filter As Integer = OptionsControlMain.MC_FILTER.SelectedIndex
-        WriteAttribute(writer, "filter", CType(filter, String))
+        WriteAttribute(writer, "filter", OptionsControlMain.MC_FILTER.SelectedIndex)
 
     End Sub
 
@@ -202,34 +199,32 @@ Public Class Form1
 
             writer.WriteElementString("MultiPageMode", "0")
 
-            Dim lang As String
-
-            lang = ""
+            Dim lang As String = ""
             If (MC_LANGUAGE.SelectedItem IsNot Nothing) Then
                 lang = MC_LANGUAGE.SelectedItem.ToString()
             End If
 
             ' An empty or blank selection falls back to "english".
             If lang.Trim.Length = 0 Then
-                lang = ("english")
+                lang = "english"
             End If
             writer.WriteElementString("Language", lang)
 
 
             writer.WriteStartElement("Editable")
 
-            writer.WriteElementString("colormode", CType(GetValueFromToggle(OptionsControlMain.TG_E_COLORMODE), String))
-            writer.WriteElementString("dpi", CType(GetValueFromToggle(OptionsControlMain.TG_E_DPI), String))
-            writer.WriteElementString("laser", CType(GetValueFromToggle(OptionsControlMain.TG_E_LASER), String))
-            writer.WriteElementString("led", CType(GetValueFromToggle(OptionsControlMain.TG_E_LED), String))
-            writer.WriteElementString("flash", CType(GetValueFromToggle(OptionsControlMain.TG_E_FLASH), String))
-            writer.WriteElementString("autocrop", CType(GetValueFromToggle(OptionsControlMain.TG_E_AUTOCROP), String))
-            writer.WriteElementString("autoscan", CType(GetValueFromToggle(OptionsControlMain.TG_E_AUTOSCAN), String))
+            writer.WriteElementString("colormode", GetValueFromToggle(OptionsControlMain.TG_E_COLORMODE))
+            writer.WriteElementString("dpi", GetValueFromToggle(OptionsControlMain.TG_E_DPI))
+            writer.WriteElementString("laser", GetValueFromToggle(OptionsControlMain.TG_E_LASER))
+            writer.WriteElementString("led", GetValueFromToggle(OptionsControlMain.TG_E_LED))
+            writer.WriteElementString("flash", GetValueFromToggle(OptionsControlMain.TG_E_FLASH))
+            writer.WriteElementString("autocrop", GetValueFromToggle(OptionsControlMain.TG_E_AUTOCROP))
+            writer.WriteElementString("autoscan", GetValueFromToggle(OptionsControlMain.TG_E_AUTOSCAN))
 
-            writer.WriteElementString("resizable", CType(GetValueFromToggle(OptionsControlMain.TG_E_RESIZEABLE), String))
-            writer.WriteElementString("autominimize", CType(GetValueFromToggle(OptionsControlMain.TG_E_AUTOMINIMIZE), String))
-            writer.WriteElementString("whitebalance", CType(GetValueFromToggle(OptionsControlMain.TG_E_WHITEBALANCE), String))
-            writer.WriteElementString("orientation", CType(GetValueFromToggle(OptionsControlMain.TG_E_ORIENTATION), String))
+            writer.WriteElementString("resizable", GetValueFromToggle(OptionsControlMain.TG_E_RESIZEABLE))
+            writer.WriteElementString("autominimize", GetValueFromToggle(OptionsControlMain.TG_E_AUTOMINIMIZE))
+            writer.WriteElementString("whitebalance", GetValueFromToggle(OptionsControlMain.TG_E_WHITEBALANCE))
+            writer.WriteElementString("orientation", GetValueFromToggle(OptionsControlMain.TG_E_ORIENTATION))
 
             writer.WriteEndElement()
             ' Closes Settings, so Targets and Orientations are siblings of Settings under Global.

@@ -211,7 +211,6 @@ Public Class SaveTargetControl
             If fs.ShowDialog = Windows.Forms.DialogResult.OK Then
                 m_path_str = fs.SelectedPath
                 Me.ML_PATH.Text = fs.SelectedPath
-                Dim eee As Environment.SpecialFolder = fs.RootFolder
             Else
                 ' Cancelling the dialog falls back to Desktop, which raises
                 ' MR_DESKTOP_CheckedChanged and clears the path.
@@ -225,21 +224,12 @@ Public Class SaveTargetControl
 
     Private Sub ÄndereNameToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ÄndereNameToolStripMenuItem.Click
 
-        Dim vbMessage As Object
-        Dim vBTitle As String = String.Empty
-        Dim defaultvalue As String = String.Empty
-        Dim message As String = String.Empty
-        vBTitle = "Namen des Ziels eingeben."
-        message = "Namen des Ziels eingeben."
-        defaultvalue = ""
-
-
-        vbMessage = InputBox(message, vBTitle, defaultvalue, -1, -1)
+        Dim newName As String = InputBox("Namen des Ziels eingeben.", "Namen des Ziels eingeben.", "", -1, -1)
 
         ' InputBox returns an empty string on cancel, so an empty entry keeps the old name.
-        If Not vbMessage.ToString.Length = 0 Then
-            m_name_str = vbMessage
-            Me.NameTile.Text = vbMessage
+        If Not newName.Length = 0 Then
+            m_name_str = newName
+            Me.NameTile.Text = newName
         End If
 
 

@@ -104,8 +104,6 @@ Public Class SaveTargetControlList
         'remove from target list and rearrange 
         If Not target Is Nothing Then
 
-            Dim i As Integer = 0
-            Dim foundindex As Integer = 0
             Dim found As Boolean = False
             For Each ctl As Object In TB_MAIN.Controls
                 Console.WriteLine(ctl.GetType.ToString)
@@ -114,13 +112,11 @@ Public Class SaveTargetControlList
                     Dim saveTarget As SaveTargetControl = CType(ctl, SaveTargetControl)
                     If Not saveTarget Is Nothing Then
                         If saveTarget.GetTargetGuid = target.GetTargetGuid Then
-                            foundindex = i
                             found = True
                             Exit For
                         End If
                     End If
                 End If
-                i += 1
             Next
             If found Then
 
